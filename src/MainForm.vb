@@ -457,7 +457,7 @@ Public Class MainForm
 
     Gem_Sys = SYS_MENATZ
     MENU_SYS_MENATZ.Checked = True
-    GemSysStat.Text = "Menatapach Gematria"
+    GemSysStat.Text = "Menatzpach Gematria"
   End Sub
 
   Private Sub MENU_SYS_MISPAR_K_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_SYS_MISPAR_K.Click
