@@ -47,26 +47,25 @@ Public Class MainFormTests
     Assert.Equal("Simple Gematria", Window.GemSysStat.Text)
   End Sub
 
+  ' Calculate, then Enter in the box, each give its total and leave the other box's total alone.
+  Private Shared Sub CalculateAndEnterGiveTheTotal(ByVal box As TextBox, ByVal calculate As Button, ByVal total As TextBox, ByVal otherTotal As TextBox)
+    box.Text = "שלום"
+    calculate.PerformClick()
+    Assert.Equal("376", total.Text)
+    box.Text = "אמת"
+    PressEnter(box)
+    Assert.Equal("441", total.Text)
+    Assert.Equal("", otherTotal.Text)
+  End Sub
+
   <Fact>
   Public Sub Box1CalculateAndEnterGiveItsTotal()
-    Window.uText1.Text = "שלום"
-    Window.Btn_Calc1.PerformClick()
-    Assert.Equal("376", Window.GemDisp1.Text)
-    Window.uText1.Text = "אמת"
-    PressEnter(Window.uText1)
-    Assert.Equal("441", Window.GemDisp1.Text)
-    Assert.Equal("", Window.GemDisp2.Text)
+    CalculateAndEnterGiveTheTotal(Window.uText1, Window.Btn_Calc1, Window.GemDisp1, Window.GemDisp2)
   End Sub
 
   <Fact>
   Public Sub Box2CalculateAndEnterGiveItsTotal()
-    Window.uText2.Text = "שלום"
-    Window.Btn_Calc2.PerformClick()
-    Assert.Equal("376", Window.GemDisp2.Text)
-    Window.uText2.Text = "אמת"
-    PressEnter(Window.uText2)
-    Assert.Equal("441", Window.GemDisp2.Text)
-    Assert.Equal("", Window.GemDisp1.Text)
+    CalculateAndEnterGiveTheTotal(Window.uText2, Window.Btn_Calc2, Window.GemDisp2, Window.GemDisp1)
   End Sub
 
   <Fact>
