@@ -503,7 +503,12 @@ Public Class MainForm
         Total = G1 * G2
       Case OP_DIVIDE
         ' / gives a Double, and storing it in the Integer total rounds to the nearest whole
-        ' number, with halves going to the even one: 7 / 2 gives 4, and 5 / 2 gives 2.
+        ' number, with halves going to the even one: 7 / 2 gives 4, and 5 / 2 gives 2. A second
+        ' total of 0 gives no quotient, so the total is left blank.
+        If G2 = 0 Then
+          dispTotal.Text = ""
+          Exit Sub
+        End If
         Total = G1 / G2
     End Select
 

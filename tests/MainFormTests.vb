@@ -97,6 +97,9 @@ Public Class MainFormTests
     Window.uText1.Text = "ה"
     Window.Btn_Equals.PerformClick()
     Assert.Equal("2", Window.dispTotal.Text)
+    Window.uText2.Text = ""
+    Window.Btn_Equals.PerformClick()
+    Assert.Equal("", Window.dispTotal.Text)
   End Sub
 
   <Fact>
