@@ -10,7 +10,7 @@ Public Class MainForm
   ''' The system and operator codes are set here, before any handler can compare against them. The
   ''' four systems and the four operators must each keep distinct values.
   ''' </summary>
-  Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     SYS_GEMAT = 0
     SYS_ATBASH = 1
     SYS_MENATZ = 2
@@ -57,7 +57,7 @@ Public Class MainForm
 
   End Sub
 
-  Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uText1.TextChanged
+  Private Sub uText1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uText1.TextChanged
 
 
   End Sub
@@ -415,7 +415,7 @@ Public Class MainForm
   End Sub
 
 
-  Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Subtract.Click
+  Private Sub Btn_Subtract_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Subtract.Click
     Oprtr = OP_SUBTRACT
   End Sub
 
