@@ -2,7 +2,7 @@ Imports System.Globalization
 
 Public Class MainForm
   Dim Gem_Sys As Integer
-  Dim SYS_GEMAT As Integer, SYS_ATBASH As Integer, SYS_MENATZ As Integer, SYS_MISPAR_K As Object
+  Dim SYS_GEMAT As Integer, SYS_ATBASH As Integer, SYS_MENATZ As Integer, SYS_MISPAR_K As Integer
   Dim Oprtr As Integer
   Dim OP_ADD As Integer, OP_SUBTRACT As Integer, OP_MULTIPLY As Integer, OP_DIVIDE As Integer
 
