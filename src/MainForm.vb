@@ -21,8 +21,8 @@ Public Class MainForm
     OP_MULTIPLY = 2
     OP_DIVIDE = 3
 
-    ' 0 is OP_ADD, so "=" adds until another operator button is pressed.
-    Oprtr = 0
+    ' "=" adds until another operator button is pressed.
+    Oprtr = OP_ADD
 
     ' Matches the designer, where Simple Gematria starts checked and is shown in the status bar.
     Gem_Sys = SYS_GEMAT
