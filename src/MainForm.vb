@@ -28,7 +28,6 @@ Public Class MainForm
     Gem_Sys = SYS_GEMAT
 
     Dim foundHebrew As Boolean
-    Dim hebrewLanguage As InputLanguage
     Dim x As InputLanguage
     Dim langName As String
 
@@ -51,9 +50,7 @@ Public Class MainForm
     End If
 
     ' Switches keyboard input to Hebrew so the boxes receive the letters the tables match.
-    Dim MyCultureInfo As CultureInfo = New CultureInfo("he-IL")
-    hebrewLanguage = InputLanguage.FromCulture(MyCultureInfo)
-    InputLanguage.CurrentInputLanguage = hebrewLanguage
+    InputLanguage.CurrentInputLanguage = InputLanguage.FromCulture(New CultureInfo("he-IL"))
 
   End Sub
 
